@@ -1,0 +1,17 @@
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        loadnodes()
+
+    End Sub
+
+    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' Docked Panel2 follows the client height, so the player panel copies it.
+        Panel1.Height = Panel2.Height
+        Panel1.Width = Me.Width - (Panel2.Width + 2)
+    End Sub
+    Private Sub trvst_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvst.AfterSelect
+        ' Each selection plays the stream URL stored in that node's Tag.
+        AxWindowsMediaPlayer1.URL = trvst.SelectedNode.Tag
+    End Sub
+End Class
