@@ -16,6 +16,7 @@ Namespace AxWMPLib
             Set(ByVal value As String)
                 _url = value
                 Text = value
+                Refresh()
             End Set
         End Property
 
