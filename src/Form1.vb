@@ -8,7 +8,7 @@ Public Class Form1
     Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Docked Panel2 follows the client height, so the player panel copies it.
         Panel1.Height = Panel2.Height
-        Panel1.Width = Me.Width - (Panel2.Width + 2)
+        Panel1.Width = Me.ClientSize.Width - (Panel2.Width + 2)
     End Sub
     Private Sub loadnodes()
         ' channels.txt beside the program: one channel a line, category text|channel name|stream URL.

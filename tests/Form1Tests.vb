@@ -56,7 +56,8 @@ Public Class Form1Tests
         Using form = OpenForm1()
             form.Size = New System.Drawing.Size(900, 500)
             Assert.Equal(form.Panel2.Height, form.Panel1.Height)
-            Assert.Equal(form.Width - (form.Panel2.Width + 2), form.Panel1.Width)
+            Assert.Equal(form.ClientSize.Width - (form.Panel2.Width + 2), form.Panel1.Width)
+            Assert.InRange(form.Panel1.Right, 0, form.Panel2.Left)
         End Using
     End Sub
 End Class
